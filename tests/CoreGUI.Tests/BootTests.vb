@@ -4,12 +4,11 @@ Public Class BootTests
 
     <Fact>
     Public Sub BootBuildsTheFileSystemAndAppliesThePolicies()
-        Using New WorkFolder()
-            Dim main = CoreGUI.My.MyProject.Forms.Form1
-            main.Show()
+        Using folder As New WorkFolder()
+            Dim main = folder.StartMainWindow()
 
-            For Each folder In {"c:\cgui", "c:\cgui\aps", "c:\cgui\events", "c:\cgui\inf", "c:\cgui\inst", "c:\cgui\programs", "c:\cgui\autostart\"}
-                Assert.True(Directory.Exists(folder), folder)
+            For Each name In {"c:\cgui", "c:\cgui\aps", "c:\cgui\events", "c:\cgui\inf", "c:\cgui\inst", "c:\cgui\programs", "c:\cgui\autostart\"}
+                Assert.True(Directory.Exists(name), name)
             Next
             For Each part In {"bstrap", "f1", "OnlineUpdates", "tasklistz", "coresettings", "themeEngine", "MyCloudLillith", "CLPEnterprise", "AutomaticUpdates"}
                 Assert.True(Directory.Exists("c:\cgui\programs\" & part), part)

@@ -13,6 +13,31 @@ Public NotInheritable Class WorkFolder
         Directory.SetCurrentDirectory(Location)
     End Sub
 
+    ''' <summary>Starts the program as My.Application does: the main window, which runs the boot.</summary>
+    Public Function StartMainWindow() As CoreGUI.Form1
+        Dim main = CoreGUI.My.MyProject.Forms.Form1
+        main.Show()
+        Return main
+    End Function
+
+    ''' <summary>Opens the Task Manager from the main window's menu, with the given User Processiz system file.</summary>
+    Public Function OpenTaskManager(ByVal systemProcesses As String) As CoreGUI.tasklistz
+        Dim main = StartMainWindow()
+        File.WriteAllText("c:\cgui\CGSYSPROC.gui", systemProcesses)
+        main.TaskManagerToolStripMenuItem.PerformClick()
+        Return CoreGUI.My.MyProject.Forms.tasklistz
+    End Function
+
+    ''' <summary>Runs the message loop until the condition holds or ten seconds pass.</summary>
+    Public Shared Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim clock = Stopwatch.StartNew()
+        Do Until condition() OrElse clock.Elapsed.TotalSeconds > 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return condition()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             f.Close()
