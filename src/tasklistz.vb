@@ -1,8 +1,9 @@
 Public Class tasklistz
     ''' <summary>
-    ''' One Thread object per form; it can be started once, so any later Start on it throws.
+    ''' One Thread object per form; it can be started once, so any later Start on it throws. It runs
+    ''' in the background, so it never keeps the program alive.
     ''' </summary>
-    Dim thread As New Threading.Thread(AddressOf procspd)
+    Dim thread As New Threading.Thread(AddressOf procspd) With {.IsBackground = True}
     Public cpu As New PerformanceCounter
     Public gpu As New PerformanceCounter
     Dim cp As Integer = 0
@@ -27,7 +28,7 @@ Public Class tasklistz
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ssreload()
     End Sub
 
@@ -145,8 +146,9 @@ Public Class tasklistz
                 ' Mixed case is fine because both reads lower-case the line before comparing.
                 My.Computer.FileSystem.WriteAllText("c:\cgui\inf\tasklistz.dll", "AOT=false" & Environment.NewLine & "uXPm=false", False)
                 ' The file now exists, so this call takes the read branch and also starts the
-                ' thread and rescans; the outer call then continues to its own Start below.
+                ' thread and rescans; the outer call then ends.
                 taskzinit()
+                Exit Sub
             Catch ex As Exception
                 unsignedAppCrashLog = ex.Message.ToString
                 unsignedCrash()
@@ -155,7 +157,6 @@ Public Class tasklistz
         End If
 
         Try
-            ' A second Start on the same thread throws and is reported through unsignedCrash.
             thread.Start()
         Catch ex As Exception
             unsignedAppCrashLog = ex.Message.ToString
@@ -266,7 +267,7 @@ Public Class tasklistz
             Else
                 frb.Stop()
                 Dim x As New AppCrash
-                x.Label1.Text.Replace("APPNAME", "Task Manager")
+                x.Label1.Text = x.Label1.Text.Replace("APPNAME", "Task Manager")
                 x.TextBox1.AppendText(Environment.NewLine & ex.Message.ToString & Environment.NewLine & "Task manager will continue to work with limited functionality.")
                 x.ShowDialog()
             End If
@@ -275,8 +276,8 @@ Public Class tasklistz
 
     Public Sub procspd()
         Try
-            ' The loop has no exit condition and no pause; it ends only when the thread is
-            ' aborted.
+            ' The loop has no exit condition; it reads once every frb interval and ends only
+            ' when the thread is aborted.
             Do
                 Try
                     Dim wmi = GetObject("WinMgmts:")
@@ -287,13 +288,14 @@ Public Class tasklistz
                     unsignedAppCrashLog = ex.Message.ToString
                     unsignedCrash()
                 End Try
+                Threading.Thread.Sleep(frb.Interval)
             Loop Until True = False
         Catch ex As Exception
             ' An abort is matched by its message text and ends the thread silently.
             If ex.Message.ToString.ToLower = "thread was being aborted.".ToLower Then
             Else
                 Dim x As New AppCrash
-                x.Label1.Text.Replace("APPNAME", "Task Manager")
+                x.Label1.Text = x.Label1.Text.Replace("APPNAME", "Task Manager")
                 x.TextBox1.AppendText(Environment.NewLine & ex.Message.ToString)
                 x.ShowDialog()
                 Me.Close()
@@ -380,7 +382,7 @@ Public Class tasklistz
         x.Show()
     End Sub
 
-    Private Sub UpdateUserProcessizSystemFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateUserProcessizSystemFileToolStripMenuItem.Click
+    Private Sub UpdateUserProcessizSystemFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateUserProcessizSystemFileToolStripMenuItem.Click, Button2.Click
         Try
             If My.Computer.FileSystem.FileExists(instdir & "\CGSYSPROC.gui") Then
                 Try

@@ -17,4 +17,30 @@ Public Class TaskManagerTests
             If valueOf("cpu MHz").Any() Then Assert.True(CInt(speed.Value) > 0)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FirstOpenWritesItsSettingsWithoutAnError()
+        Using folder As New WorkFolder()
+            Dim taskManager = folder.OpenTaskManager("System")
+
+            Assert.Equal({"AOT=false", "uXPm=false"}, File.ReadAllLines("c:\cgui\inf\tasklistz.dll"))
+            Assert.Equal("An error occurred but the exception was not received.", taskManager.unsignedAppCrashLog)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RescanNowRefillsTheLists()
+        Using folder As New WorkFolder()
+            Dim taskManager = folder.OpenTaskManager("System")
+            taskManager.DataGridView1.Rows.Clear()
+            taskManager.UoProc.Rows.Clear()
+
+            taskManager.TabControl1.SelectedTab = taskManager.TabPage5
+            taskManager.Button3.PerformClick()
+
+            Dim own = Process.GetCurrentProcess().ProcessName
+            Assert.Contains(taskManager.DataGridView1.Rows.Cast(Of DataGridViewRow), Function(r) Equals(r.Cells(0).Value, own))
+            Assert.Contains(taskManager.UoProc.Rows.Cast(Of DataGridViewRow), Function(r) Equals(r.Cells(0).Value, own))
+        End Using
+    End Sub
 End Class
