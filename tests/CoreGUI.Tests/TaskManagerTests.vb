@@ -1,5 +1,48 @@
 Public Class TaskManagerTests
 
+    Private Shared Function NamesIn(ByVal list As DataGridView) As List(Of String)
+        Return list.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub FirstOpenWithoutTheSystemFileOffersToWriteIt()
+        Using folder As New WorkFolder(), answers As New ModalAnswerer(Sub(f) If TypeOf f Is CoreGUI.updUSRlist Then DirectCast(f, CoreGUI.updUSRlist).Button1.PerformClick() Else f.Close())
+            folder.StartMainWindow().TaskManagerToolStripMenuItem.PerformClick()
+
+            Assert.Single(answers.Seen.OfType(Of CoreGUI.updUSRlist)())
+            Assert.Equal(CoreGUI.My.Resources.CGSYSPROC, File.ReadAllText("c:\cgui\CGSYSPROC.gui"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FirstOpenWritesItsSettingsWithoutAnError()
+        Using folder As New WorkFolder()
+            Dim taskManager = folder.OpenTaskManager("System")
+
+            Assert.Equal({"AOT=false", "uXPm=false"}, File.ReadAllLines("c:\cgui\inf\tasklistz.dll"))
+            Assert.Equal("An error occurred but the exception was not received.", taskManager.unsignedAppCrashLog)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ListsEveryProcessSortedAndTheUserProcessesApartAndAppliesItsSettings()
+        Dim own = Process.GetCurrentProcess().ProcessName
+        Using folder As New WorkFolder()
+            Dim taskManager = folder.OpenTaskManager(own, "AOT=true" & vbCrLf & "uXPm=true")
+
+            Dim names = NamesIn(taskManager.DataGridView1)
+            Assert.Contains(own, names)
+            Assert.Equal(names.OrderBy(Function(n) n, StringComparer.CurrentCulture), names)
+            Assert.Equal("Task Manager - CoreGUI\int\tasklistz - " & names.Count & " processiz", taskManager.Text)
+            Dim users = NamesIn(taskManager.UoProc)
+            Assert.DoesNotContain(own, users)
+            Assert.Equal(names.Where(Function(n) Not own.ToLower().Contains(n.ToLower())).OrderBy(Function(n) n), users.OrderBy(Function(n) n))
+            Assert.True(taskManager.TopMost)
+            Assert.True(taskManager.XPModeForceUpdateMemoryToolStripMenuItem.Checked)
+            Assert.True(WorkFolder.WaitFor(Function() Regex.IsMatch(taskManager.freerambartext.Text, "^[1-9]\d*/\d+MB$")), taskManager.freerambartext.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ShowsTheCpuFactsOfProcCpuinfoAndItsSpeedAfterATick()
         Dim cpuinfo = File.ReadAllLines("/proc/cpuinfo").Where(Function(l) l.Contains(":")).
@@ -19,28 +62,63 @@ Public Class TaskManagerTests
     End Sub
 
     <Fact>
-    Public Sub FirstOpenWritesItsSettingsWithoutAnError()
+    Public Sub ATickFillsTheMeters()
         Using folder As New WorkFolder()
             Dim taskManager = folder.OpenTaskManager("System")
 
-            Assert.Equal({"AOT=false", "uXPm=false"}, File.ReadAllLines("c:\cgui\inf\tasklistz.dll"))
-            Assert.Equal("An error occurred but the exception was not received.", taskManager.unsignedAppCrashLog)
+            Assert.True(WorkFolder.WaitFor(Function() Regex.IsMatch(taskManager.freerambartext.Text, "^[1-9]\d*/\d+MB\r?\n\d+GB / [1-9]\d*GB$")), taskManager.freerambartext.Text)
+            Assert.Matches("^[1-9]\d* processiz$", taskManager.Label1.Text)
+            Assert.Matches("^\d+% CPU$", taskManager.Label2.Text)
+            Assert.True(WorkFolder.WaitFor(Function() Regex.IsMatch(taskManager.Label12.Text, "^Processes: [1-9]\d*$")), taskManager.Label12.Text)
         End Using
     End Sub
 
     <Fact>
-    Public Sub RescanNowRefillsTheLists()
-        Using folder As New WorkFolder()
+    Public Sub MenuItemsAndTheRamBarDoTheirWork()
+        Using folder As New WorkFolder(), answers As New ModalAnswerer()
             Dim taskManager = folder.OpenTaskManager("System")
+
+            For Each speed In {(taskManager.Realtime100ToolStripMenuItem, 100), (taskManager.VeryFast500ToolStripMenuItem, 500), (taskManager.FastToolStripMenuItem, 1000), (taskManager.Slow5000ToolStripMenuItem, 5000), (taskManager.Default2000ToolStripMenuItem, 2000)}
+                speed.Item1.PerformClick()
+                Assert.Equal(speed.Item2, taskManager.frb.Interval)
+            Next
+            taskManager.AlwaysOnTopToolStripMenuItem.PerformClick()
+            Assert.True(taskManager.TopMost)
+            taskManager.AlwaysOnTopToolStripMenuItem.PerformClick()
+            Assert.False(taskManager.TopMost)
+            taskManager.XPModeForceUpdateMemoryToolStripMenuItem.PerformClick()
+            Assert.True(taskManager.UseXPmode)
+
+            File.WriteAllText("c:\cgui\CGSYSPROC.gui", "stale")
+            taskManager.UpdateUserProcessizSystemFileToolStripMenuItem.PerformClick()
+            Assert.Equal(CoreGUI.My.Resources.CGSYSPROC, File.ReadAllText("c:\cgui\CGSYSPROC.gui"))
+
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(taskManager.freerambar, {EventArgs.Empty})
+            Assert.Equal("FreeRAMbar based application: Current Values:" & Environment.NewLine & "Max: " & taskManager.freerambar.Maximum & Environment.NewLine & "Min: 0" & Environment.NewLine & "Current: " & taskManager.freerambar.Value, ModalAnswerer.MessageOf(answers.Seen.Last()))
+
+            taskManager.DataGridView1.Rows.Clear()
+            taskManager.RescanToolStripMenuItem.PerformClick()
+            Assert.Contains(Process.GetCurrentProcess().ProcessName, NamesIn(taskManager.DataGridView1))
+            taskManager.ExitToolStripMenuItem1.PerformClick()
+            Assert.True(taskManager.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SettingsTabRescansAndUpdatesTheUserProcessesDatabase()
+        Using folder As New WorkFolder(), answers As New ModalAnswerer()
+            Dim taskManager = folder.OpenTaskManager("stale")
             taskManager.DataGridView1.Rows.Clear()
             taskManager.UoProc.Rows.Clear()
-
             taskManager.TabControl1.SelectedTab = taskManager.TabPage5
-            taskManager.Button3.PerformClick()
 
+            taskManager.Button3.PerformClick()
             Dim own = Process.GetCurrentProcess().ProcessName
-            Assert.Contains(taskManager.DataGridView1.Rows.Cast(Of DataGridViewRow), Function(r) Equals(r.Cells(0).Value, own))
-            Assert.Contains(taskManager.UoProc.Rows.Cast(Of DataGridViewRow), Function(r) Equals(r.Cells(0).Value, own))
+            Assert.Contains(own, NamesIn(taskManager.DataGridView1))
+            Assert.Contains(own, NamesIn(taskManager.UoProc))
+
+            taskManager.Button2.PerformClick()
+            Assert.Equal(CoreGUI.My.Resources.CGSYSPROC, File.ReadAllText("c:\cgui\CGSYSPROC.gui"))
         End Using
     End Sub
 End Class

@@ -20,10 +20,14 @@ Public NotInheritable Class WorkFolder
         Return main
     End Function
 
-    ''' <summary>Opens the Task Manager from the main window's menu, with the given User Processiz system file.</summary>
-    Public Function OpenTaskManager(ByVal systemProcesses As String) As CoreGUI.tasklistz
+    ''' <summary>
+    ''' Opens the Task Manager from the main window's menu, with the given User Processiz system file
+    ''' and, where given, its settings file inf\tasklistz.dll.
+    ''' </summary>
+    Public Function OpenTaskManager(ByVal systemProcesses As String, Optional ByVal settings As String = Nothing) As CoreGUI.tasklistz
         Dim main = StartMainWindow()
         File.WriteAllText("c:\cgui\CGSYSPROC.gui", systemProcesses)
+        If settings IsNot Nothing Then File.WriteAllText("c:\cgui\inf\tasklistz.dll", settings)
         main.TaskManagerToolStripMenuItem.PerformClick()
         Return CoreGUI.My.MyProject.Forms.tasklistz
     End Function
