@@ -19,4 +19,9 @@ Public Class taskzchooseact
         End Try
         Me.Close()
     End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Shown without ShowDialog, so the button's DialogResult alone does not close it.
+        Me.Close()
+    End Sub
 End Class
