@@ -49,7 +49,7 @@ Namespace Global.System.Management
                 Case "win32_processor"
                     Return processors.Select(Function(p) New ManagementObject(
                         "Name", If(Find(p, "model name"), If(Find(p, "Hardware"), "")),
-                        "NumberOfCores", If(Find(p, "cpu cores") Is Nothing, p.Count, CInt(Find(p, "cpu cores"))),
+                        "NumberOfCores", CInt(If(Find(p, "cpu cores"), CStr(p.Count))),
                         "CurrentClockSpeed", ClockSpeed(p))).ToList()
                 Case "win32_computersystem"
                     Return New List(Of ManagementObject) From {New ManagementObject("NumberOfProcessors", processors.Count)}
