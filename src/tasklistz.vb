@@ -367,9 +367,8 @@ Public Class tasklistz
 
     Private Sub tasklistz_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Try
-            ' Errors are swallowed so closing is never blocked, for example when the thread was
-            ' never started.
-            thread.Suspend()
+            ' Errors are swallowed so closing is never blocked. The abort ends procspd's loop.
+            thread.Abort()
             frb.Stop()
         Catch ex As Exception
         End Try

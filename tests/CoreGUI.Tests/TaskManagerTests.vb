@@ -99,8 +99,10 @@ Public Class TaskManagerTests
             taskManager.DataGridView1.Rows.Clear()
             taskManager.RescanToolStripMenuItem.PerformClick()
             Assert.Contains(Process.GetCurrentProcess().ProcessName, NamesIn(taskManager.DataGridView1))
+            Dim speedReader = DirectCast(GetType(CoreGUI.tasklistz).GetField("thread", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(taskManager), Threading.Thread)
             taskManager.ExitToolStripMenuItem1.PerformClick()
             Assert.True(taskManager.IsDisposed)
+            Assert.True(speedReader.Join(5000), "the CPU speed reader still runs after the window closed")
         End Using
     End Sub
 
