@@ -41,11 +41,10 @@ Public Class tasklistz
         Debug.WriteLine("[tasklistz] SSReload: Checking processiz...")
         For Each p In Process.GetProcesses
             If SysProcFound Then
-                ' The list is reread for every process. Matching is a case-insensitive substring
-                ' test, so a process named "host" counts as a system process if any listed name
-                ' contains "host".
+                ' The list is reread for every process. Matching is case-insensitive against whole
+                ' lines, so a process named "host" is not taken for the listed "dllhost".
                 Dim SysProcFile As String = My.Computer.FileSystem.ReadAllText("c:\cgui\CGSYSPROC.gui")
-                If SysProcFile.ToLower.Contains(p.ProcessName.ToString.ToLower) Then
+                If SysProcFile.ToLower.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Contains(p.ProcessName.ToString.ToLower) Then
                 Else
                     ' Inserting at row 0 lists user processes in reverse enumeration order, since
                     ' this grid is never sorted.

@@ -36,7 +36,7 @@ Public Class TaskManagerTests
             Assert.Equal("Task Manager - CoreGUI\int\tasklistz - " & names.Count & " processiz", taskManager.Text)
             Dim users = NamesIn(taskManager.UoProc)
             Assert.DoesNotContain(own, users)
-            Assert.Equal(names.Where(Function(n) Not own.ToLower().Contains(n.ToLower())).OrderBy(Function(n) n), users.OrderBy(Function(n) n))
+            Assert.Equal(names.Where(Function(n) n.ToLower() <> own.ToLower()).OrderBy(Function(n) n), users.OrderBy(Function(n) n))
             Assert.True(taskManager.TopMost)
             Assert.True(taskManager.XPModeForceUpdateMemoryToolStripMenuItem.Checked)
             Assert.True(WorkFolder.WaitFor(Function() Regex.IsMatch(taskManager.freerambartext.Text, "^[1-9]\d*/\d+MB$")), taskManager.freerambartext.Text)
