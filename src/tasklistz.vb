@@ -285,7 +285,8 @@ Public Class tasklistz
                     Next
                 Catch ex As Exception
                     unsignedAppCrashLog = ex.Message.ToString
-                    unsignedCrash()
+                    ' The crash window is made on the window's own thread, which runs its messages.
+                    Me.BeginInvoke(New MethodInvoker(AddressOf unsignedCrash))
                 End Try
                 Threading.Thread.Sleep(frb.Interval)
             Loop Until True = False
