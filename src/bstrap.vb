@@ -5,6 +5,7 @@ Public Class bstrap
         ' The steps below add 5 six times and 15 three times, for a total of 75 against the bar's
         ' default maximum of 100.
         ProgressBar1.Increment(e2)
+        Application.DoEvents()
     End Sub
 
     Public Sub pc(Optional ByVal stat As String = "NR")
@@ -55,7 +56,7 @@ Public Class bstrap
 
     End Sub
 
-    Private Sub bstrap_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub bstrap_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         cs("[bstrap] bstrap start time: " & DateTime.Now)
         Debug.WriteLine("[bstrap] bstrap start time: " & DateTime.Now)
         ' Star Policy Picker.

@@ -47,6 +47,8 @@ Public NotInheritable Class WorkFolder
             f.Close()
             f.Dispose()
         Next
+        ' The splash, shown with ShowDialog, is only hidden when it closes; a new start shows a new one.
+        CoreGUI.My.MyProject.Forms.bstrap = Nothing
         Directory.SetCurrentDirectory(previous)
         Directory.Delete(Location, True)
     End Sub
