@@ -19,6 +19,9 @@ Public Class EndProcessTests
         Dim byName = Process.Start(sleeper, "60")
         Using folder As New WorkFolder()
             Dim taskManager = folder.OpenTaskManager("System")
+            For Each list In {taskManager.DataGridView1, taskManager.UoProc}
+                Assert.DoesNotContain(list.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells(0).Value Is Nothing)
+            Next
 
             taskManager.TabControl1.SelectedTab = taskManager.TabPage1
             EndFromList(taskManager.DataGridView1, byId.Id.ToString())
