@@ -56,7 +56,7 @@ Public Class bstrap
 
     End Sub
 
-    Private Sub bstrap_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub bstrap_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         cs("[bstrap] bstrap start time: " & DateTime.Now)
         Debug.WriteLine("[bstrap] bstrap start time: " & DateTime.Now)
         ' Star Policy Picker.

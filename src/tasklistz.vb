@@ -28,7 +28,7 @@ Public Class tasklistz
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ssreload()
     End Sub
 
