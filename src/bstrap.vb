@@ -1,10 +1,10 @@
 Public Class bstrap
 
     ' Start Spec
-    Public Sub inc(Optional ByVal e2 As Integer = 1)
+    Public Sub inc(Optional ByVal amount As Integer = 1)
         ' The steps below add 5 six times and 15 three times, for a total of 75 against the bar's
         ' default maximum of 100.
-        ProgressBar1.Increment(e2)
+        ProgressBar1.Increment(amount)
         Application.DoEvents()
     End Sub
 
@@ -80,10 +80,10 @@ Public Class bstrap
             End Try
 
             ' Important check to prevent multiload.
-            Dim allorp = Process.GetProcessesByName("CoreGUI")
+            Dim running = Process.GetProcessesByName("CoreGUI")
             ' Any running process named CoreGUI blocks the replacement logon program, so it is
             ' never started twice.
-            If allorp.Count > 0 Then
+            If running.Count > 0 Then
             Else
                 Try
                     Process.Start("c:\cgui\logonui.exe")
