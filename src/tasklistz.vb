@@ -122,15 +122,13 @@ Public Class tasklistz
         If My.Computer.FileSystem.FileExists("c:\cgui\inf\tasklistz.dll") Then
             Try
                 'AOT option
-                Dim r As Integer = 0
-                Dim config As String = IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(r).ToString
+                Dim config As String = IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(0).ToString
                 If config.ToLower = "aot=false" Then
                 Else
                     Me.TopMost = True
                 End If
                 'UXPM option
-                r = 1
-                config = IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(r).ToString
+                config = IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(1).ToString
                 If config.ToLower = "uxpm=false" Then
                 Else
                     XPModeForceUpdateMemoryToolStripMenuItem.Checked = True
@@ -196,18 +194,14 @@ Public Class tasklistz
                 freerambar.Minimum = 0
                 freerambar.Value = _TOTALRAM - _AVAILABLERAM
             Else
-                ' MB to GB, rounded: 8192 gives 8 and 1536 gives 2. The Math.Round calls below get
-                ' integers that are already rounded.
+                ' MB to GB, rounded: 8192 gives 8 and 1536 gives 2.
                 _TOTALRAM = CType(_TOTALRAM / 1024, Integer)
                 _AVAILABLERAM = CType(_AVAILABLERAM / 1024, Integer)
                 ' Both numbers in the added text line are in GB.
-                Dim _TOTALRAMXP As Integer = _TOTALRAM
-                _TOTALRAM = Math.Round(_TOTALRAM)
-                _AVAILABLERAM = Math.Round(_AVAILABLERAM)
                 freerambar.Maximum = _TOTALRAM
                 freerambar.Value = _TOTALRAM - _AVAILABLERAM
                 Try
-                    freerambartext.Text = freerambartext.Text & Environment.NewLine & _TOTALRAMXP - _AVAILABLERAM & "GB / " & _TOTALRAM & "GB"
+                    freerambartext.Text = freerambartext.Text & Environment.NewLine & _TOTALRAM - _AVAILABLERAM & "GB / " & _TOTALRAM & "GB"
                 Catch ex As Exception
                     unsignedAppCrashLog = Me.Name & " failed to update FRB module properties..." & Environment.NewLine & ex.Message.ToString
                     unsignedCrash()
@@ -346,13 +340,12 @@ Public Class tasklistz
         _AVAILABLERAM = CType(_AVAILABLERAM / 1024, Integer)
         _TOTALRAM = CType(_TOTALRAM / 1024, Integer)
         _AVAILABLERAM = CType(_AVAILABLERAM / 1024, Integer)
-        Dim _TOTALRAM_MAX As Integer = _TOTALRAM
         freerambar.Maximum = _TOTALRAM
         freerambar.Value = _TOTALRAM - _AVAILABLERAM
         MsgBox("FreeRAMbar based application: Current Values:" & Environment.NewLine & "Max: " & Me.freerambar.Maximum & Environment.NewLine & "Min: " & Me.freerambar.Minimum & Environment.NewLine & "Current: " & freerambar.Value.ToString)
         MsgBox("Max detected @ " & _TOTALRAM)
         MsgBox("WorkingOut detected @ " & _AVAILABLERAM)
-        MsgBox("Curuse detected @ " & _TOTALRAM_MAX)
+        MsgBox("Curuse detected @ " & _TOTALRAM)
     End Sub
 
     Private Sub AlwaysOnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AlwaysOnTopToolStripMenuItem.Click
