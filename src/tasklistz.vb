@@ -283,7 +283,7 @@ Public Class tasklistz
                     Me.BeginInvoke(New MethodInvoker(AddressOf unsignedCrash))
                 End Try
                 Threading.Thread.Sleep(frb.Interval)
-            Loop Until True = False
+            Loop
         Catch ex As Exception
             ' An abort is matched by its message text and ends the thread silently.
             If ex.Message.ToString.ToLower = "thread was being aborted.".ToLower Then
