@@ -1,7 +1,7 @@
 Public Class TaskManagerTests
 
     Private Shared Function NamesIn(ByVal list As DataGridView) As List(Of String)
-        Return list.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+        Return list.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
     End Function
 
     <Fact>
