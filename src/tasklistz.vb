@@ -40,19 +40,26 @@ Public Class tasklistz
         UoProc.Rows.Clear()
         Debug.WriteLine("[tasklistz] SSReload: Checking processiz...")
         For Each p In Process.GetProcesses
+            ' A process that ended after it was listed has no name to read; it is left out.
+            Dim ProcessName As String
+            Try
+                ProcessName = p.ProcessName
+            Catch ex As InvalidOperationException
+                Continue For
+            End Try
             If SysProcFound Then
                 ' The list is reread for every process. Matching is case-insensitive against whole
                 ' lines, so a process named "host" is not taken for the listed "dllhost".
                 Dim SysProcFile As String = My.Computer.FileSystem.ReadAllText("c:\cgui\CGSYSPROC.gui")
-                If SysProcFile.ToLower.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Contains(p.ProcessName.ToString.ToLower) Then
+                If SysProcFile.ToLower.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Contains(ProcessName.ToLower) Then
                 Else
                     ' Inserting at row 0 lists user processes in reverse enumeration order, since
                     ' this grid is never sorted.
-                    UoProc.Rows.Insert(0, {p.ProcessName.ToString, p.Id.ToString})
+                    UoProc.Rows.Insert(0, {ProcessName, p.Id.ToString})
                 End If
             Else
             End If
-            DataGridView1.Rows.Insert(0, {p.ProcessName.ToString, p.Id.ToString})
+            DataGridView1.Rows.Insert(0, {ProcessName, p.Id.ToString})
             ProcessCount += 1
         Next
         Debug.WriteLine("[tasklistz] SSReload: Updated. Setting proccount")

@@ -107,6 +107,22 @@ Public Class TaskManagerTests
     End Sub
 
     <Fact>
+    Public Sub RescansGoOnWhileShortProcessesStartAndEnd()
+        Using folder As New WorkFolder(), shortProcesses As Process = Process.Start("/bin/sh", "-c ""while :; do /bin/true; done""")
+            Try
+                Dim taskManager = folder.OpenTaskManager("System")
+
+                For i = 1 To 20
+                    taskManager.RescanToolStripMenuItem.PerformClick()
+                    Assert.Equal("Task Manager - CoreGUI\int\tasklistz - " & taskManager.DataGridView1.Rows.Count & " processiz", taskManager.Text)
+                Next
+            Finally
+                shortProcesses.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SettingsTabRescansAndUpdatesTheUserProcessesDatabase()
         Using folder As New WorkFolder(), answers As New ModalAnswerer()
             Dim taskManager = folder.OpenTaskManager("stale")
